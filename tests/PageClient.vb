@@ -34,7 +34,7 @@ Public Class PageClient
 
     ' The shown settings rows, as PARAMID=PARAMVALUE.
     Public Function Rows() As String()
-        Return Regex.Matches(Html, "_lblParamid"">([^<]*)</span>.*?<input name=""[^""]*txtParamvalue"" type=""text"" value=""([^""]*)""", RegexOptions.Singleline).Cast(Of Match).Select(Function(m) WebUtility.HtmlDecode(m.Groups(1).Value & "=" & m.Groups(2).Value)).ToArray()
+        Return Regex.Matches(Html, "lblParamid[^>]*>([^<]*)</span>.*?<input type=""text""(?: value=""([^""]*)"")? name=""[^""]*txtParamvalue""", RegexOptions.Singleline).Cast(Of Match).Select(Function(m) WebUtility.HtmlDecode(m.Groups(1).Value & "=" & m.Groups(2).Value)).ToArray()
     End Function
 
     Private Sub Send(body As String)
@@ -51,7 +51,7 @@ Public Class PageClient
             Html = reader.ReadToEnd()
         End Using
         Fields.Clear()
-        For Each tag As Match In Regex.Matches(Html, "<(input|select) ([^>]*)>(.*?</select>)?", RegexOptions.Singleline)
+        For Each tag As Match In Regex.Matches(Html, "<(input|select) ([^>]*)>((?<=<select [^>]*>).*?</select>)?", RegexOptions.Singleline)
             Dim attrs As String = tag.Groups(2).Value
             Dim name As String = Attr(attrs, "name")
             If name = "" OrElse attrs.Contains("disabled=") OrElse Attr(attrs, "type") = "button" Then Continue For
@@ -67,6 +67,19 @@ Public Class PageClient
     Private Shared Function Attr(text As String, name As String) As String
         Return Regex.Match(text, "\b" & name & "=""([^""]*)""").Groups(1).Value
     End Function
+
+    ' Runs the action while the test server's database cannot be opened: a folder stands in its place.
+    Public Shared Sub WithoutDatabase(action As Action)
+        Dim database As String = Path.Combine(Site, "App_Data", "Eclaim.db")
+        File.Move(database, database & ".away")
+        Directory.CreateDirectory(database)
+        Try
+            action()
+        Finally
+            Directory.Delete(database)
+            File.Move(database & ".away", database)
+        End Try
+    End Sub
 
     ' The first column of the query's rows, from the test server's database.
     Public Shared Function Query(sql As String) As String()

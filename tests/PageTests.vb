@@ -1,3 +1,4 @@
+Imports System.IO
 Imports Xunit
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -10,5 +11,75 @@ Public Class PageTests
         Assert.Equal(3, hospitals.Length)
         Assert.Equal({"0=--Select--"}.Concat(hospitals), page.Options("DdlHospital"))
         Assert.Equal({"=--Select--", "ERX=ERx/Claim", "ERXPH=ERx-Pharmacy", "EAUTH=E-Authorization", "CEED=CEED", "PBM=PBM", "AVMERE=AVMERE", "INS=InsuranceValidator"}, page.Options("ddlEclaimType"))
+    End Sub
+End Class
+
+Public Class SettingsTests
+    <Fact>
+    Public Sub ShowListsTheHospitalsSettingsOfTheTypeAndLocksTheType()
+        Dim page As New PageClient()
+        page.Click("btnShow", "DdlHospital", "H01", "ddlEclaimType", "ERX")
+        Assert.Equal(PageClient.Query("SELECT PARAMID || '=' || PARAMVALUE FROM ECLAIM_SETTINGS WHERE HO_CODE = 'H01' AND PARAMTYPE = 'ERX' ORDER BY PARAMID"), page.Rows())
+        Assert.Equal(2, page.Rows().Length)
+        Assert.Contains("<select name=""ddlEclaimType"" disabled=""disabled""", page.Html)
+        Assert.Matches("id=""btnShow""[^>]* disabled=""disabled""", page.Html)
+    End Sub
+
+    <Fact>
+    Public Sub ShowWithNoRowsOrNoTypeWarnsNoDataFound()
+        Dim page As New PageClient()
+        page.Click("btnShow", "DdlHospital", "H03", "ddlEclaimType", "ERX")
+        Assert.Contains("ShowError('Warning' , 'No data found')", page.Html)
+        Assert.Empty(page.Rows())
+        page = New PageClient()
+        page.Click("btnShow", "DdlHospital", "H01")
+        Assert.Contains("ShowError('Warning' , 'No data found')", page.Html)
+        Assert.Empty(page.Rows())
+    End Sub
+
+    <Fact>
+    Public Sub ClearResetsAndUnlocksTheTypeAndEmptiesTheList()
+        Dim page As New PageClient()
+        page.Click("btnShow", "DdlHospital", "H01", "ddlEclaimType", "ERX")
+        page.Click("btnClear")
+        Assert.Empty(page.Rows())
+        Assert.Equal("", page.Fields("ddlEclaimType"))
+        Assert.DoesNotContain("disabled=", page.Html)
+    End Sub
+
+    <Fact>
+    Public Sub SaveStoresTheEditedValuesOfTheShownRows()
+        Dim untouched As String = "SELECT PARAMID || '=' || PARAMVALUE FROM ECLAIM_SETTINGS WHERE HO_CODE <> 'H01' OR PARAMTYPE <> 'ERX' ORDER BY PARAMID"
+        Dim before As String() = PageClient.Query(untouched)
+        Dim page As New PageClient()
+        page.Click("btnShow", "DdlHospital", "H01", "ddlEclaimType", "ERX")
+        page.Click("btnSave", "rptEclaimSettings$ctl01$txtParamvalue", "https://erx.example.org/new", "rptEclaimSettings$ctl02$txtParamvalue", "newuser")
+        Assert.Contains("ShowError('Info' , 'Data saved successfully')", page.Html)
+        Assert.Contains("SetDataTable();", page.Html)
+        page.Click("btnClear")
+        page.Click("btnShow", "ddlEclaimType", "ERX")
+        Assert.Equal({"ERX_URL_H01=https://erx.example.org/new", "ERX_USER_H01=newuser"}, page.Rows())
+        Assert.Equal(before, PageClient.Query(untouched))
+    End Sub
+
+    <Fact>
+    Public Sub SaveChecksTheChoicesAndReportsAFailedUpdate()
+        Assert.Contains("ShowError('Warning' , 'Please select any hospital')", New PageClient().Click("btnSave", "ddlEclaimType", "ERX"))
+        Assert.Contains("ShowError('Warning' , 'Please select any type')", New PageClient().Click("btnSave", "DdlHospital", "H01"))
+        Assert.Contains("ShowError('Warning' , 'Nothing to save')", New PageClient().Click("btnSave"))
+        Dim page As New PageClient()
+        page.Click("btnShow", "DdlHospital", "H02", "ddlEclaimType", "ERX")
+        PageClient.WithoutDatabase(Sub() page.Click("btnSave"))
+        Assert.Contains("ShowError('Error' , 'Failed to save')", page.Html)
+    End Sub
+
+    <Fact>
+    Public Sub AnExceptionInAHandlerIsLoggedAndThePageStillAnswers()
+        Dim log As String = Path.Combine(PageClient.Site, "App_Data", "ErrorLog.txt")
+        File.Delete(log)
+        Dim page As New PageClient()
+        PageClient.WithoutDatabase(Sub() page.Click("btnShow", "DdlHospital", "H01", "ddlEclaimType", "ERX"))
+        Assert.Contains("<select name=""DdlHospital""", page.Html)
+        Assert.Contains("Method : LoadSettings , Exception: ", File.ReadAllText(log))
     End Sub
 End Class
