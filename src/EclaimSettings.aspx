@@ -64,6 +64,7 @@
                                             <asp:ListItem Value="PBM">PBM</asp:ListItem>
                                             <asp:ListItem Value="AVMERE">AVMERE</asp:ListItem>
                                              <asp:ListItem Value="INS">InsuranceValidator</asp:ListItem>
+                                            <asp:ListItem Value="OTHERS">Others</asp:ListItem>
                                         </asp:DropDownList>
 
 

@@ -138,7 +138,7 @@ Partial Class Insurance_EclaimSettings
 
                 If txtpId2.Value.Trim() <> "" Then
                     ctr = 1
-                    success2 = _eclaimBLL.SaveEclaimSettings("" & txtpId2.Value.Trim().Replace(",", "") & "", "" & txtpvalue2.Value.Trim().Replace(",", "") & "", Me.DdlHospital.SelectedValue.Trim())
+                    success2 = _eclaimBLL.SaveEclaimSettings("" & txtpId2.Value.Trim().Replace("'", "") & "", "" & txtpvalue2.Value.Trim().Replace(",", "") & "", Me.DdlHospital.SelectedValue.Trim())
                 End If
 
                 If txtpId3.Value.Trim() <> "" Then

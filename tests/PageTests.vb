@@ -10,7 +10,7 @@ Public Class PageTests
         Dim hospitals As String() = PageClient.Query("SELECT MH_CODE || '=' || MHC_DESC FROM MST_HOSPITAL ORDER BY MH_CODE")
         Assert.Equal(3, hospitals.Length)
         Assert.Equal({"0=--Select--"}.Concat(hospitals), page.Options("DdlHospital"))
-        Assert.Equal({"=--Select--", "ERX=ERx/Claim", "ERXPH=ERx-Pharmacy", "EAUTH=E-Authorization", "CEED=CEED", "PBM=PBM", "AVMERE=AVMERE", "INS=InsuranceValidator"}, page.Options("ddlEclaimType"))
+        Assert.Equal({"=--Select--", "ERX=ERx/Claim", "ERXPH=ERx-Pharmacy", "EAUTH=E-Authorization", "CEED=CEED", "PBM=PBM", "AVMERE=AVMERE", "INS=InsuranceValidator", "OTHERS=Others"}, page.Options("ddlEclaimType"))
     End Sub
 End Class
 
@@ -81,5 +81,27 @@ Public Class SettingsTests
         PageClient.WithoutDatabase(Sub() page.Click("btnShow", "DdlHospital", "H01", "ddlEclaimType", "ERX"))
         Assert.Contains("<select name=""DdlHospital""", page.Html)
         Assert.Contains("Method : LoadSettings , Exception: ", File.ReadAllText(log))
+    End Sub
+
+    <Fact>
+    Public Sub SaveOfOthersStoresTheNewPairsForTheHospital()
+        Dim page As New PageClient()
+        page.Click("btnShow", "DdlHospital", "H03", "ddlEclaimType", "OTHERS")
+        Assert.Contains("SetDataTable();", page.Html)
+        page.Click("btnSave", "txtpId1", "NEW_URL_H03", "txtpvalue1", "https://new.example.org", "txtpId2", "NEW_'KEY_H03", "txtpvalue2", "k1")
+        Assert.Contains("ShowError('Info' , 'Data saved successfully')", page.Html)
+        Assert.Equal({"NEW_KEY_H03=k1=H03=OTHERS", "NEW_URL_H03=https://new.example.org=H03=OTHERS"}, PageClient.Query("SELECT PARAMID || '=' || PARAMVALUE || '=' || HO_CODE || '=' || PARAMTYPE FROM ECLAIM_SETTINGS WHERE PARAMID LIKE 'NEW%' ORDER BY PARAMID"))
+        Assert.Equal("", page.Fields("txtpId1") & page.Fields("txtpvalue1") & page.Fields("txtpId2") & page.Fields("txtpvalue2"))
+    End Sub
+
+    <Fact>
+    Public Sub SaveOfOthersAsksForValuesAndKeepsTheInputsWhenAPairFails()
+        Dim page As New PageClient()
+        page.Click("btnShow", "DdlHospital", "H02", "ddlEclaimType", "OTHERS")
+        Assert.Contains("ShowError('Warning' , 'Please enter values')", page.Click("btnSave"))
+        page.Click("btnSave", "txtpId3", "PBM_URL_H02", "txtpvalue3", "duplicate")
+        Assert.Contains("ShowError('Error' , 'Failed to save')", page.Html)
+        Assert.Equal("PBM_URL_H02=duplicate", page.Fields("txtpId3") & "=" & page.Fields("txtpvalue3"))
+        Assert.Equal({"https://pbm.example.org/h02"}, PageClient.Query("SELECT PARAMVALUE FROM ECLAIM_SETTINGS WHERE PARAMID = 'PBM_URL_H02'"))
     End Sub
 End Class

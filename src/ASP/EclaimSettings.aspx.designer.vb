@@ -209,6 +209,14 @@ Namespace ASP
         End Function
 
         <DebuggerNonUserCode>
+        Private Function BuildOthersItem() As ListItem
+            Dim item As New ListItem()
+            item.Value = "OTHERS"
+            item.Text = "Others"
+            Return item
+        End Function
+
+        <DebuggerNonUserCode>
         Private Sub BuildEclaimTypeItems(items As ListItemCollection)
             Dim selectItem As ListItem = BuildSelectItem()
             items.Add(selectItem)
@@ -226,6 +234,8 @@ Namespace ASP
             items.Add(avmereItem)
             Dim insItem As ListItem = BuildInsItem()
             items.Add(insItem)
+            Dim othersItem As ListItem = BuildOthersItem()
+            items.Add(othersItem)
         End Sub
 
         <DebuggerNonUserCode>
