@@ -37,8 +37,7 @@ Namespace ASP
 
         <DebuggerNonUserCode>
         Private Function BuildTitle() As HtmlTitle
-            Dim pageTitle As New HtmlTitle()
-            Return pageTitle
+            Return New HtmlTitle()
         End Function
 
         <DebuggerNonUserCode>
@@ -105,33 +104,23 @@ Namespace ASP
         <DebuggerNonUserCode>
         Private Function BuildHead() As HtmlHead
             Dim head As New HtmlHead("head")
-            Dim pageTitle As HtmlTitle = BuildTitle()
-            Dim faviconLink, emrStyleLink, nsStyleLink, patientRecordLink, jqueryUiLink, styleFormsLink, emrStyleUpperLink As HtmlLink
             Dim parser As IParserAccessor = head
-            parser.AddParsedSubObject(pageTitle)
-            faviconLink = BuildFaviconLink()
-            parser.AddParsedSubObject(faviconLink)
-            emrStyleLink = BuildEmrStyleLink()
-            parser.AddParsedSubObject(emrStyleLink)
-            nsStyleLink = BuildNsStyleLink()
-            parser.AddParsedSubObject(nsStyleLink)
-            patientRecordLink = BuildPatientRecordLink()
-            parser.AddParsedSubObject(patientRecordLink)
-            jqueryUiLink = BuildJqueryUiLink()
-            parser.AddParsedSubObject(jqueryUiLink)
+            parser.AddParsedSubObject(BuildTitle())
+            parser.AddParsedSubObject(BuildFaviconLink())
+            parser.AddParsedSubObject(BuildEmrStyleLink())
+            parser.AddParsedSubObject(BuildNsStyleLink())
+            parser.AddParsedSubObject(BuildPatientRecordLink())
+            parser.AddParsedSubObject(BuildJqueryUiLink())
             parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(0, 430, True))
-            styleFormsLink = BuildStyleFormsLink()
-            parser.AddParsedSubObject(styleFormsLink)
-            emrStyleUpperLink = BuildEmrStyleUpperLink()
-            parser.AddParsedSubObject(emrStyleUpperLink)
+            parser.AddParsedSubObject(BuildStyleFormsLink())
+            parser.AddParsedSubObject(BuildEmrStyleUpperLink())
             parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(430, 1898, True))
             Return head
         End Function
 
         <DebuggerNonUserCode>
         Private Function BuildScriptManager() As ScriptManager
-            Dim manager As New ScriptManager()
-            Return manager
+            Return New ScriptManager()
         End Function
 
         <DebuggerNonUserCode>
@@ -297,9 +286,8 @@ Namespace ASP
         End Function
 
         Public Sub LblParamid_DataBinding(sender As Object, e As EventArgs)
-            Dim item As RepeaterItem
             Dim lblParamid As Label = CType(sender, Label)
-            item = CType(lblParamid.BindingContainer, RepeaterItem)
+            Dim item As RepeaterItem = CType(lblParamid.BindingContainer, RepeaterItem)
             lblParamid.Text = Convert.ToString(item.DataItem("PARAMID"), CultureInfo.CurrentCulture)
         End Sub
 
@@ -315,23 +303,18 @@ Namespace ASP
         End Function
 
         Public Sub TxtParamvalue_DataBinding(sender As Object, e As EventArgs)
-            Dim item As RepeaterItem
             Dim txtParamvalue As TextBox = CType(sender, TextBox)
-            item = CType(txtParamvalue.BindingContainer, RepeaterItem)
+            Dim item As RepeaterItem = CType(txtParamvalue.BindingContainer, RepeaterItem)
             txtParamvalue.Text = Convert.ToString(item.DataItem("PARAMVALUE"), CultureInfo.CurrentCulture)
         End Sub
 
         <DebuggerNonUserCode>
         Private Sub BuildEclaimItem(container As Control)
-            Dim lblParamid As Label
-            Dim txtParamvalue As TextBox
             Dim parser As IParserAccessor = container
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    <tr>" & vbCrLf & "                                        <td style=""width: 20%;"">" & vbCrLf & "                                          " & vbCrLf & "                                            "))
-            lblParamid = BuildLblParamid()
-            parser.AddParsedSubObject(lblParamid)
+            parser.AddParsedSubObject(BuildLblParamid())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 20%;"">" & vbCrLf & "                                            "))
-            txtParamvalue = BuildTxtParamvalue()
-            parser.AddParsedSubObject(txtParamvalue)
+            parser.AddParsedSubObject(BuildTxtParamvalue())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        </td>" & vbCrLf & vbCrLf & "                                    </tr>" & vbCrLf & "                                "))
         End Sub
 
@@ -360,11 +343,9 @@ Namespace ASP
             CType(div, IAttributeAccessor).SetAttribute("class", "LGBorder")
             CType(div, IAttributeAccessor).SetAttribute("style", "width: 100%; box-sizing: border-box; height: 100%; border: none")
             div.ID = "divEclaim"
-            Dim rpt As Repeater
             Dim parser As IParserAccessor = div
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-            rpt = BuildRptEclaimSettings()
-            parser.AddParsedSubObject(rpt)
+            parser.AddParsedSubObject(BuildRptEclaimSettings())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                "))
             Return div
         End Function
@@ -433,11 +414,9 @@ Namespace ASP
         <DebuggerNonUserCode>
         Private Function BuildRow1IdCell() As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
-            Dim input As HtmlInputText
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
-            input = BuildTxtpId1()
-            parser.AddParsedSubObject(input)
+            parser.AddParsedSubObject(BuildTxtpId1())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        "))
             Return cell
         End Function
@@ -455,11 +434,9 @@ Namespace ASP
         <DebuggerNonUserCode>
         Private Function BuildRow1ValueCell() As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
-            Dim input As HtmlInputText
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
-            input = BuildTxtpvalue1()
-            parser.AddParsedSubObject(input)
+            parser.AddParsedSubObject(BuildTxtpvalue1())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        "))
             Return cell
         End Function
@@ -503,11 +480,9 @@ Namespace ASP
         <DebuggerNonUserCode>
         Private Function BuildRow2IdCell() As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
-            Dim input As HtmlInputText
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
-            input = BuildTxtpId2()
-            parser.AddParsedSubObject(input)
+            parser.AddParsedSubObject(BuildTxtpId2())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        "))
             Return cell
         End Function
@@ -525,11 +500,9 @@ Namespace ASP
         <DebuggerNonUserCode>
         Private Function BuildRow2ValueCell() As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
-            Dim input As HtmlInputText
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
-            input = BuildTxtpvalue2()
-            parser.AddParsedSubObject(input)
+            parser.AddParsedSubObject(BuildTxtpvalue2())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        "))
             Return cell
         End Function
@@ -573,11 +546,9 @@ Namespace ASP
         <DebuggerNonUserCode>
         Private Function BuildRow3IdCell() As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
-            Dim input As HtmlInputText
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
-            input = BuildTxtpId3()
-            parser.AddParsedSubObject(input)
+            parser.AddParsedSubObject(BuildTxtpId3())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        "))
             Return cell
         End Function
@@ -595,11 +566,9 @@ Namespace ASP
         <DebuggerNonUserCode>
         Private Function BuildRow3ValueCell() As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
-            Dim input As HtmlInputText
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
-            input = BuildTxtpvalue3()
-            parser.AddParsedSubObject(input)
+            parser.AddParsedSubObject(BuildTxtpvalue3())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        "))
             Return cell
         End Function
@@ -643,11 +612,9 @@ Namespace ASP
         <DebuggerNonUserCode>
         Private Function BuildRow4IdCell() As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
-            Dim input As HtmlInputText
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
-            input = BuildTxtpId4()
-            parser.AddParsedSubObject(input)
+            parser.AddParsedSubObject(BuildTxtpId4())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        "))
             Return cell
         End Function
@@ -665,11 +632,9 @@ Namespace ASP
         <DebuggerNonUserCode>
         Private Function BuildRow4ValueCell() As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
-            Dim input As HtmlInputText
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
-            input = BuildTxtpvalue4()
-            parser.AddParsedSubObject(input)
+            parser.AddParsedSubObject(BuildTxtpvalue4())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        "))
             Return cell
         End Function
@@ -713,11 +678,9 @@ Namespace ASP
         <DebuggerNonUserCode>
         Private Function BuildRow5IdCell() As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
-            Dim input As HtmlInputText
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
-            input = BuildTxtpId5()
-            parser.AddParsedSubObject(input)
+            parser.AddParsedSubObject(BuildTxtpId5())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        "))
             Return cell
         End Function
@@ -735,11 +698,9 @@ Namespace ASP
         <DebuggerNonUserCode>
         Private Function BuildRow5ValueCell() As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
-            Dim input As HtmlInputText
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
-            input = BuildTxtpvalue5()
-            parser.AddParsedSubObject(input)
+            parser.AddParsedSubObject(BuildTxtpvalue5())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        "))
             Return cell
         End Function
@@ -798,11 +759,9 @@ Namespace ASP
             CType(div, IAttributeAccessor).SetAttribute("style", "width: 100%; color: black; height: 100%; box-sizing: border-box; border: none; display: none;")
             CType(div, IAttributeAccessor).SetAttribute("class", "LGBorder")
             div.ID = "divParam"
-            Dim table As HtmlTable
             Dim parser As IParserAccessor = div
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                "))
-            table = BuildTblNewParam()
-            parser.AddParsedSubObject(table)
+            parser.AddParsedSubObject(BuildTblNewParam())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
             Return div
         End Function
@@ -824,32 +783,21 @@ Namespace ASP
 
         <DebuggerNonUserCode>
         Private Sub BuildContentTemplate(container As Control)
-            Dim hospitalList, eclaimTypeList As DropDownList
-            Dim showButton, clearButton As HtmlInputButton
-            Dim eclaimDiv, paramDiv As HtmlGenericControl
-            Dim saveButton As HtmlInputButton
             Dim parser As IParserAccessor = container
             parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(3138, 761, True))
-            hospitalList = BuildDdlHospital()
-            parser.AddParsedSubObject(hospitalList)
+            parser.AddParsedSubObject(BuildDdlHospital())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    </td>" & vbCrLf & "                                    <td style=""width: 15%;"">Integration Type</td>" & vbCrLf & "                                    <td style=""width: 200px;"">" & vbCrLf & "                                        "))
-            eclaimTypeList = BuildDdlEclaimType()
-            parser.AddParsedSubObject(eclaimTypeList)
+            parser.AddParsedSubObject(BuildDdlEclaimType())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & vbCrLf & vbCrLf & "                                    </td>" & vbCrLf & "                                    <td style=""width: 107px;"">" & vbCrLf & "                                          "))
-            showButton = BuildBtnShow()
-            parser.AddParsedSubObject(showButton)
+            parser.AddParsedSubObject(BuildBtnShow())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    </td>" & vbCrLf & "                                    <td>" & vbCrLf & "                                          "))
-            clearButton = BuildBtnClear()
-            parser.AddParsedSubObject(clearButton)
+            parser.AddParsedSubObject(BuildBtnClear())
             parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(3899, 315, True))
-            eclaimDiv = BuildDivEclaim()
-            parser.AddParsedSubObject(eclaimDiv)
+            parser.AddParsedSubObject(BuildDivEclaim())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-            paramDiv = BuildDivParam()
-            parser.AddParsedSubObject(paramDiv)
+            parser.AddParsedSubObject(BuildDivParam())
             parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(4214, 256, True))
-            saveButton = BuildBtnSave()
-            parser.AddParsedSubObject(saveButton)
+            parser.AddParsedSubObject(BuildBtnSave())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                      " & vbCrLf & "                    </div>" & vbCrLf & "                </div>" & vbCrLf & "            "))
         End Sub
 
@@ -867,15 +815,11 @@ Namespace ASP
             Dim form As New HtmlForm()
             form1 = form
             form.ID = "form1"
-            Dim manager As ScriptManager
-            Dim panel As UpdatePanel
             Dim parser As IParserAccessor = form
             parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(4470, 404, True))
-            manager = BuildScriptManager()
-            parser.AddParsedSubObject(manager)
+            parser.AddParsedSubObject(BuildScriptManager())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        "))
-            panel = BuildUpdatePanel1()
-            parser.AddParsedSubObject(panel)
+            parser.AddParsedSubObject(BuildUpdatePanel1())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "    "))
             Return form
         End Function
@@ -883,15 +827,11 @@ Namespace ASP
         <DebuggerNonUserCode>
         Private Sub BuildControlTree(page As insurance_eclaimsettings_aspx)
             InitializeCulture()
-            Dim head As HtmlHead
-            Dim form As HtmlForm
             Dim parser As IParserAccessor = page
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & vbCrLf & "<!DOCTYPE html>" & vbCrLf & vbCrLf & "<html xmlns=""http://www.w3.org/1999/xhtml"">" & vbCrLf))
-            head = BuildHead()
-            parser.AddParsedSubObject(head)
+            parser.AddParsedSubObject(BuildHead())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "<body>" & vbCrLf & "    "))
-            form = BuildForm1()
-            parser.AddParsedSubObject(form)
+            parser.AddParsedSubObject(BuildForm1())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "</body>" & vbCrLf & "</html>" & vbCrLf))
         End Sub
 
