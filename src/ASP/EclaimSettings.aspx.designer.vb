@@ -12,7 +12,7 @@ Namespace ASP
 
         Private Shared initialized As Boolean
         Private Shared stringResource As Object
-        Private Shared fileDependencies As Object
+        Private Shared wrappedFileDependencies As Object
 
         <DebuggerNonUserCode>
         Public Sub New()
@@ -23,7 +23,7 @@ Namespace ASP
                 Dim dependencies(1) As String
                 dependencies(0) = "~/Insurance/EclaimSettings.aspx"
                 dependencies(1) = "~/Insurance/EclaimSettings.aspx.vb"
-                fileDependencies = Me.GetWrappedFileDependencies(dependencies)
+                wrappedFileDependencies = Me.GetWrappedFileDependencies(dependencies)
                 initialized = True
             End If
             Me.Server.ScriptTimeout = 30000000
@@ -840,7 +840,7 @@ Namespace ASP
             MyBase.FrameworkInitialize()
             Me.SetStringResourcePointer(stringResource, 0)
             Me.BuildControlTree(Me)
-            Me.AddWrappedFileDependencies(fileDependencies)
+            Me.AddWrappedFileDependencies(wrappedFileDependencies)
             Me.Request.ValidateInput()
         End Sub
 
