@@ -39,8 +39,8 @@ Partial Class Insurance_EclaimSettings
 
         ' Index 0 keeps the placeholder first, ahead of the bound hospitals.
         Me.DdlHospital.Items.Insert(0, New ListItem("--Select--", "0"))
-        ' DropDownList throws when this value matches no item, including an empty session value.
-        ' Page_Load then logs it and skips the empty repeater bind.
+        ' On a first load a value that matches no item, such as an empty session value, selects
+        ' nothing and leaves the placeholder shown.
         Me.DdlHospital.SelectedValue = CStr(Session("HoCode"))
     End Sub
 
