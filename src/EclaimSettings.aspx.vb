@@ -133,27 +133,27 @@ Partial Class Insurance_EclaimSettings
                 ' blank.
                 If txtpId1.Value.Trim() <> "" Then
                     ctr = 1
-                    success1 = _eclaimBLL.SaveEclaimSettings("" & txtpId1.Value.Trim().Replace("'", "") & "", "" & txtpvalue1.Value.Trim().Replace(",", "") & "", Me.DdlHospital.SelectedValue.Trim())
+                    success1 = _eclaimBLL.SaveEclaimSettings(txtpId1.Value.Trim().Replace("'", ""), txtpvalue1.Value.Trim().Replace(",", ""), Me.DdlHospital.SelectedValue.Trim())
                 End If
 
                 If txtpId2.Value.Trim() <> "" Then
                     ctr = 1
-                    success2 = _eclaimBLL.SaveEclaimSettings("" & txtpId2.Value.Trim().Replace("'", "") & "", "" & txtpvalue2.Value.Trim().Replace(",", "") & "", Me.DdlHospital.SelectedValue.Trim())
+                    success2 = _eclaimBLL.SaveEclaimSettings(txtpId2.Value.Trim().Replace("'", ""), txtpvalue2.Value.Trim().Replace(",", ""), Me.DdlHospital.SelectedValue.Trim())
                 End If
 
                 If txtpId3.Value.Trim() <> "" Then
                     ctr = 1
-                    success3 = _eclaimBLL.SaveEclaimSettings("" & txtpId3.Value.Trim().Replace("'", "") & "", "" & txtpvalue3.Value.Trim().Replace(",", "") & "", Me.DdlHospital.SelectedValue.Trim())
+                    success3 = _eclaimBLL.SaveEclaimSettings(txtpId3.Value.Trim().Replace("'", ""), txtpvalue3.Value.Trim().Replace(",", ""), Me.DdlHospital.SelectedValue.Trim())
                 End If
 
                 If txtpId4.Value.Trim() <> "" Then
                     ctr = 1
-                    success4 = _eclaimBLL.SaveEclaimSettings("" & txtpId4.Value.Trim().Replace("'", "") & "", "" & txtpvalue4.Value.Trim().Replace(",", "") & "", Me.DdlHospital.SelectedValue.Trim())
+                    success4 = _eclaimBLL.SaveEclaimSettings(txtpId4.Value.Trim().Replace("'", ""), txtpvalue4.Value.Trim().Replace(",", ""), Me.DdlHospital.SelectedValue.Trim())
                 End If
 
                 If txtpId5.Value.Trim() <> "" Then
                     ctr = 1
-                    success5 = _eclaimBLL.SaveEclaimSettings("" & txtpId5.Value.Trim().Replace("'", "") & "", "" & txtpvalue5.Value.Trim().Replace(",", "") & "", Me.DdlHospital.SelectedValue.Trim())
+                    success5 = _eclaimBLL.SaveEclaimSettings(txtpId5.Value.Trim().Replace("'", ""), txtpvalue5.Value.Trim().Replace(",", ""), Me.DdlHospital.SelectedValue.Trim())
                 End If
 
                 ' This check comes after the saves, but ctr stays 0 only when no save was made.
